@@ -36,6 +36,10 @@ Partial Friend Class Form1
     Private Sub MainMenu1_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles MainMenu1.ItemClicked
 
     End Sub
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        '新規作成の状態で開く
+        _mnuNew_0_Click(sender, e)
+    End Sub
     Private Sub _mnuNew_0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _mnuNew_0.Click
         'フォームを初期状態に戻す
         'コントロールアレイの値を一括して変更する

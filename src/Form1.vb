@@ -66,10 +66,9 @@ Partial Friend Class Form1
 
     ''' <summary>
     ''' First index is the field (1 to 22; 0 is not used). Second index is the record, with record 0
-    ''' holding the column captions. The array must be sized to at least 23 by TargetRec+1 before
-    ''' setData or GetData runs.
+    ''' holding the column captions. Records run from 1 to 101, the last that > and >> reach.
     ''' </summary>
-    Private DataTable(,) As String
+    Private DataTable(22, 101) As String
     ''' <summary>
     ''' Record column that setData writes and GetData reads. As a Short it cannot go past 32767.
     ''' </summary>

@@ -10,6 +10,8 @@ Partial Friend Class Form3
     Dim PathName As String
 	Dim TargetRec As Short
 	Dim MaxRec As Short
+	Dim DataTable(22, 4) As String '試用版は 3 件まで。> と >> はレコード 4 で止まる
+	Const FileFilter As String = "csvファイル(*.csv)|*.csv"
 
     Public WithEvents Text13 As System.Windows.Forms.TextBox
     Public WithEvents Text14 As System.Windows.Forms.TextBox
@@ -578,6 +580,8 @@ Partial Friend Class Form3
     End Sub
 
     Private Sub Form3_Load_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        '新規作成の状態で開く
+        _mnuNew_0_Click(sender, e)
 
     End Sub
 

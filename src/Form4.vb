@@ -82,10 +82,10 @@ Friend Class Form4
                 TextBox4.Text = "2010-06-05"
             End If
         End If
-        ' When the "ads" file exists, Form2 opens at once and this form is disposed after it
+        ' When the "ads" file exists, Form1 opens at once and this form is disposed after it
         ' closes.
         If Dir(FileName, FileAttribute.Normal) <> "" Then
-            Dim F = New Form2
+            Dim F = New Form1
             Try
                 F.ShowDialog()                              ' 追加ダイアログ表示
                 Me.Dispose()                                ' 開始フォームを閉じる
@@ -218,7 +218,7 @@ Friend Class Form4
 
                 MsgBox("  パスワードは" & Text13.Text & " です。記録してください。")
 
-                Dim ff = New Form2
+                Dim ff = New Form1
                 Try
                     ff.ShowDialog()
                     ff.TextBox7.Text = TextBox4.Text

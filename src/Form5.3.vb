@@ -279,13 +279,13 @@ Partial Friend Class Form5
     End Sub
 
     Private Sub Text1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text1.TextChanged
-        If Val(Text12.Text) <> 0 Then
-            ' The condition tests Text12, while the formula uses Text1 and Text2. The product is
-            ' 7000 per unit of difference, for example (80 - 78) * 7000 = 14000. The same
-            ' unrounded floating-point output applies as for Text8.
+        If Val(Text2.Text) <> 0 Then
+            ' As in the Text2 handler, the target weight must be set. The product is 7000 per unit
+            ' of difference, for example (80 - 78) * 7000 = 14000. The same unrounded
+            ' floating-point output applies as for Text8.
             Text3.Text = CStr((Val(Text1.Text) - Val(Text2.Text)) * 7000)
-        ElseIf Val(Text12.Text) = 0 Then
-            ' If Text12 is blank or zero, Text3 is emptied whatever Text1 and Text2 hold.
+        ElseIf Val(Text2.Text) = 0 Then
+            ' If Text2 is blank or zero, Text3 is emptied whatever Text1 holds.
             Text3.Text = vbNullString
         End If
     End Sub
@@ -301,4 +301,178 @@ Partial Friend Class Form5
     Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
+
+    Private Sub Label18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label18.Click
+
+    End Sub
+
+    Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        '作成日
+        Label48.Text = Format(Today, "yyyy/MM/dd")
+    End Sub
+
+    Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
+        Dim A As Double
+        '消費カロリーの合計 B(3か月) C(6か月)
+        Text132.Text = CStr(Val(Text14.Text) + Val(Text69.Text) + Val(Text74.Text) + Val(Text80.Text) + Val(Text85.Text) + Val(Text91.Text) + Val(Text97.Text) + Val(Text115.Text) + Val(Text121.Text) + Val(Text129.Text))
+        Text134.Text = CStr(Val(Text16.Text) + Val(Text71.Text) + Val(Text76.Text) + Val(Text82.Text) + Val(Text87.Text) + Val(Text93.Text) + Val(Text99.Text) + Val(Text117.Text) + Val(Text123.Text) + Val(Text131.Text))
+        '削減カロリーの合計 D(3か月) E(6か月)
+        Text53.Text = CStr(Val(Text24.Text) + Val(Text28.Text) + Val(Text34.Text) + Val(Text40.Text) + Val(Text46.Text) + Val(Text52.Text) + Val(Text58.Text) + Val(Text64.Text) + Val(Text104.Text) + Val(Text110.Text) + Val(Text41.Text))
+        Text59.Text = CStr(Val(Text26.Text) + Val(Text30.Text) + Val(Text36.Text) + Val(Text42.Text) + Val(Text48.Text) + Val(Text54.Text) + Val(Text60.Text) + Val(Text66.Text) + Val(Text106.Text) + Val(Text112.Text) + Val(Text47.Text))
+        'A: 体重(Option1)または腹囲(Option2)から削減すべき総カロリー
+        If Option1.Checked Then A = Val(Text3.Text)
+        If Option2.Checked Then A = Val(Text8.Text)
+        '削減すべきカロリー残
+        Text18.Text = CStr(A - (Val(Text132.Text) + Val(Text53.Text)))
+        Text65.Text = CStr(A - (Val(Text134.Text) + Val(Text59.Text)))
+    End Sub
+
+    Private Sub Option1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option1.CheckedChanged
+        If eventSender.Checked Then Command1_Click(Command1, New System.EventArgs())
+    End Sub
+
+    Private Sub Option2_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option2.CheckedChanged
+        If eventSender.Checked Then Command1_Click(Command1, New System.EventArgs())
+    End Sub
+
+    ''' <summary>
+    ''' Copies the plan into DataTable in the order mnuSaveAs writes it: rows 1 to 21 are the
+    ''' exercise and food rows top to bottom (name, kcal, minutes or amount, times a week), then
+    ''' the weight and waist values, the ID and name, the two options and the facility name.
+    ''' </summary>
+    Sub setData()
+        Dim I, J As Short
+        For I = 1 To 21
+            For J = 0 To 3
+                DataTable(I, J) = PlanRow(I, J).Text
+            Next
+        Next
+        DataTable(1, 4) = Text1.Text
+        DataTable(2, 4) = Text2.Text
+        DataTable(3, 4) = Text6.Text
+        DataTable(4, 4) = Text7.Text
+        DataTable(1, 5) = Text141.Text
+        DataTable(2, 5) = Text17.Text
+        DataTable(1, 6) = Option1.Checked
+        DataTable(2, 6) = Option2.Checked
+        DataTable(1, 7) = TextBox1.Text
+    End Sub
+
+    ''' <summary>
+    ''' Reverse of setData. The row totals follow through the TextChanged handlers.
+    ''' </summary>
+    Sub GetData()
+        Dim I, J As Short
+        For I = 1 To 21
+            For J = 0 To 3
+                PlanRow(I, J).Text = DataTable(I, J)
+            Next
+        Next
+        Text1.Text = DataTable(1, 4)
+        Text2.Text = DataTable(2, 4)
+        Text6.Text = DataTable(3, 4)
+        Text7.Text = DataTable(4, 4)
+        Text141.Text = DataTable(1, 5)
+        Text17.Text = DataTable(2, 5)
+        Option1.Checked = DataTable(1, 6)
+        Option2.Checked = DataTable(2, 6)
+        TextBox1.Text = DataTable(1, 7)
+    End Sub
+
+    '行 1 から 10 は運動、11 から 21 は減らす飲食品。列は名前、カロリー、時間または量、回数
+    Private Function PlanRow(ByVal I As Short, ByVal J As Short) As System.Windows.Forms.TextBox
+        Dim Rows(,) As System.Windows.Forms.TextBox = { _
+            {Text111, Text11, Text12, Text13}, {Text105, Text4, Text10, Text68}, {Text98, Text5, Text72, Text73}, _
+            {Text92, Text77, Text78, Text79}, {Text86, Text9, Text83, Text84}, {Text81, Text88, Text89, Text90}, _
+            {Text75, Text94, Text95, Text96}, {Text70, Text100, Text113, Text114}, {Text67, Text118, Text119, Text120}, _
+            {Text15, Text126, Text127, Text128}, _
+            {Text139, Text19, Text20, Text23}, {Text138, Text21, Text22, Text27}, {Text137, Text31, Text32, Text33}, _
+            {Text136, Text37, Text38, Text39}, {Text135, Text43, Text44, Text45}, {Text133, Text49, Text50, Text51}, _
+            {Text130, Text55, Text56, Text57}, {Text125, Text61, Text62, Text63}, {Text124, Text101, Text102, Text103}, _
+            {Text122, Text107, Text108, Text109}, {Text116, Text25, Text29, Text35}}
+        PlanRow = Rows(I - 1, J)
+    End Function
+
+    Public Sub mnuOpen_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuOpen.Click
+        Dim I, J As Short
+        OpenFileDialog1.InitialDirectory = "C:\Metabo Check"
+        On Error GoTo ErrHandler
+        OpenFileDialog1.Filter = FileFilter
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        PathName = OpenFileDialog1.FileName
+        '名前を付けて保存と同じ順に読む
+        FileOpen(1, PathName, OpenMode.Input)
+        For I = 1 To 21
+            For J = 0 To 3
+                Input(1, DataTable(I, J))
+            Next
+        Next
+        For I = 1 To 4
+            Input(1, DataTable(I, 4))
+        Next
+        Input(1, DataTable(1, 5))
+        Input(1, DataTable(2, 5))
+        Input(1, DataTable(1, 6))
+        Input(1, DataTable(2, 6))
+        Input(1, DataTable(1, 7))
+        FileClose(1)
+        GetData()
+        Exit Sub
+ErrHandler:
+        FileClose(1)
+    End Sub
+
+    Public Sub mnuNew_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuNew.Click
+        '計画の入力欄を空にする
+        Dim I, J As Short
+        For I = 1 To 21
+            For J = 0 To 3
+                PlanRow(I, J).Text = ""
+            Next
+        Next
+        Text1.Text = ""
+        Text2.Text = ""
+        Text6.Text = ""
+        Text7.Text = ""
+        Text132.Text = ""
+        Text134.Text = ""
+        Text53.Text = ""
+        Text59.Text = ""
+        Text18.Text = ""
+        Text65.Text = ""
+    End Sub
+
+    Public Sub mnuPrint_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuPrint.Click
+        PrintForm1.Print()
+    End Sub
+
+    Public Sub mnuExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuExit.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Removes at most one rejected character per call, the first one found, and returns True if
+    ''' it removed one. Only digits, "." and characters below the space are kept.
+    ''' </summary>
+    Private Function fTextBoxNumberCheck(ByVal MyTextBox As System.Windows.Forms.TextBox) As Boolean
+        Dim I As Integer
+        fTextBoxNumberCheck = False
+        For I = 1 To Len(MyTextBox.Text)
+            If (Mid(MyTextBox.Text, I, 1) = "-" And I >= 1) Then
+                fTextBoxNumberCheck = True
+                MyTextBox.Text = Mid(MyTextBox.Text, 1, I - 1) & Mid(MyTextBox.Text, I + 1, (Len(MyTextBox.Text) - (I)))
+                Beep()
+                MyTextBox.SelectionStart = Len(MyTextBox.Text)
+                MyTextBox.Focus()
+                Exit For
+            ElseIf (Mid(MyTextBox.Text, I, 1) >= " " And Mid(MyTextBox.Text, I, 1) < "-") Or Mid(MyTextBox.Text, I, 1) > "9" Or Mid(MyTextBox.Text, I, 1) = "/" Then
+                fTextBoxNumberCheck = True
+                MyTextBox.Text = Mid(MyTextBox.Text, 1, I - 1) & Mid(MyTextBox.Text, I + 1, (Len(MyTextBox.Text) - (I)))
+                Beep()
+                MyTextBox.SelectionStart = Len(MyTextBox.Text)
+                MyTextBox.Focus()
+                Exit For
+            End If
+        Next
+    End Function
 End Class
