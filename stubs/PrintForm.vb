@@ -1,5 +1,6 @@
 'スタブ: Visual Basic PowerPacks の PrintForm の代わり (PowerPacks はこの環境のどのレジストリにもない)。
-'Form5 が使うメンバーだけを持ち、フォームを DrawToBitmap で描いて PrintDocument で 1 ページ印刷する。
+'Form5 が使うメンバーだけを持ち、画面に出ているフォームを写し取って PrintDocument で 1 ページ印刷する。
+'(Mono の DrawToBitmap は子コントロールを描かず、白紙になる。)
 
 Namespace Microsoft.VisualBasic.PowerPacks.Printing
 
@@ -18,8 +19,12 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
 
         'フォームの画像を 1 ページとして、PrintAction のとおりに印刷・プレビュー・ファイル出力する
         Public Sub Print()
-            Dim image As New Bitmap(Form.Width, Form.Height)
-            Form.DrawToBitmap(image, New Rectangle(0, 0, Form.Width, Form.Height))
+            Application.DoEvents() 'メニューを閉じ、フォームを描き終えてから写す
+            Dim area As Rectangle = Form.RectangleToScreen(Form.ClientRectangle)
+            Dim image As New Bitmap(area.Width, area.Height)
+            Using g As Graphics = Graphics.FromImage(image)
+                g.CopyFromScreen(area.Location, Point.Empty, area.Size)
+            End Using
             Dim doc As New PrintDocument
             doc.DocumentName = DocumentName
             If Not PrinterSettings Is Nothing Then doc.PrinterSettings = PrinterSettings

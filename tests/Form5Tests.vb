@@ -107,6 +107,9 @@ Public Class Form5Tests
             waited += 500
         End While
         Assert.True(Directory.GetFiles(pdf).Length > before)
+        Threading.Thread.Sleep(1000)
+        Dim page = Directory.GetFiles(pdf).OrderBy(Function(p) File.GetLastWriteTime(p)).Last()
+        Assert.True(New FileInfo(page).Length > 10000)
         plan.Dispose()
     End Sub
 End Class
