@@ -21,6 +21,7 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         Public Sub Print()
             Application.DoEvents() 'メニューを閉じ、フォームを描き終えてから写す
             Dim area As Rectangle = Form.RectangleToScreen(Form.ClientRectangle)
+            area.Intersect(Screen.GetBounds(area)) '画面の外にはみ出た部分は写せない
             Dim image As New Bitmap(area.Width, area.Height)
             Using g As Graphics = Graphics.FromImage(image)
                 g.CopyFromScreen(area.Location, Point.Empty, area.Size)

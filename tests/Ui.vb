@@ -1,6 +1,4 @@
 'テストの補助: モーダルのダイアログに順に答え、各テストを一時フォルダで動かす。
-Imports System.Collections.Generic
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Friend Module Ui
