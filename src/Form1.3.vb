@@ -27,8 +27,8 @@ Partial Friend Class Form1
 		'レコードの最後の数にによって処理を変える
 		Select Case TargetRec
 			' Select Case tests from the top, so this case wins when TargetRec is one past MaxRec.
-			' Here setData and NewData run before TargetRec advances, unlike the Case MaxRec
-			' branch below, where they run after it.
+			' Here, as in the Case MaxRec branch below, setData stores the screen in the current
+			' record before TargetRec advances.
 			Case MaxRec + 1
 				' MaxRec grows by one each time the user steps past the end, so the count follows
 				' how far the user has stepped forward.
@@ -39,12 +39,12 @@ Partial Friend Class Form1
 				lblRec.Text = "New/" & Trim(Str(TargetRec))
                 Label52.Text = Trim(Str(TargetRec))
 
-			' Stepping from the last stored record puts TargetRec at MaxRec + 1, and the label
-			' shows New/ followed by that position.
+			' Stepping from the last stored record keeps its edits, puts TargetRec at MaxRec + 1,
+			' and the label shows New/ followed by that position.
 			Case MaxRec
 				MaxRec = MaxRec
-				TargetRec = TargetRec + 1
                 setData()
+				TargetRec = TargetRec + 1
                 NewData()
                 lblRec.Text = "New/" & Trim(Str(TargetRec))
                 Label52.Text = Trim(Str(TargetRec))
@@ -411,8 +411,9 @@ Partial Friend Class Form1
             i = FreeFile()
             FileOpen(i, DataFile, OpenMode.Input)
             Dim st As String
-            ' Only the first line of the file is used as the facility name.
-            st = LineInput(i)
+            ' Only the first line of the file is used as the facility name. An empty file gives
+            ' an empty name.
+            If Not EOF(i) Then st = LineInput(i)
             Dim out_Renamed As String
             out_Renamed = st
             FileClose(i)

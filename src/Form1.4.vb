@@ -27,13 +27,16 @@ Partial Friend Class Form1
                     Dim btn As System.Windows.Forms.DialogResult = SaveFileDialog1.ShowDialog
                     If btn = System.Windows.Forms.DialogResult.OK Then
                         Dim fileName As String = SaveFileDialog1.FileName
+                    Else
+                        ' Cancelling the dialog saves nothing and keeps the program open.
+                        Exit Sub
                     End If
 
                     PathName = SaveFileDialog1.FileName
 
 
                     ' From here on any error in setData, opening or writing jumps to ErrHandle,
-                    ' which ends the application.
+                    ' which tells the user and keeps the program open.
                     On Error GoTo ErrHandle
 
                     'データ設定
@@ -94,28 +97,36 @@ Partial Friend Class Form1
             End
         End If
 
-        ' This branch writes DataTable as already filled. It neither calls setData nor rewrites
-        ' the header row.
+        ' This branch writes only after Yes. setData first stores the record on screen and the
+        ' header row.
         If Text14.Text <> "" And Val(Label52.Text) >= 1 Then
             Answer = MsgBox("上書きして保存しますか？", MsgBoxStyle.Question Or MsgBoxStyle.YesNo)
 
-            '空いているファイル番号を取得
-            ChannelNo = FreeFile()
+            If Answer = MsgBoxResult.Yes Then
+                '空いているファイル番号を取得
+                ChannelNo = FreeFile()
 
+                setData()
 
-            FileOpen(ChannelNo, PathName, OpenMode.Output)
+                FileOpen(ChannelNo, PathName, OpenMode.Output)
 
-            For I = 0 To MaxRec
-                WriteLine(ChannelNo, DataTable(1, I), DataTable(2, I), DataTable(3, I), DataTable(4, I), DataTable(5, I), DataTable(6, I), DataTable(7, I), DataTable(8, I), DataTable(9, I), DataTable(10, I), DataTable(11, I), DataTable(12, I), DataTable(13, I), DataTable(14, I), DataTable(15, I), DataTable(16, I), DataTable(17, I), DataTable(18, I), DataTable(19, I), DataTable(20, I), DataTable(21, I), DataTable(22, I))
-            Next I
+                For I = 0 To MaxRec
+                    WriteLine(ChannelNo, DataTable(1, I), DataTable(2, I), DataTable(3, I), DataTable(4, I), DataTable(5, I), DataTable(6, I), DataTable(7, I), DataTable(8, I), DataTable(9, I), DataTable(10, I), DataTable(11, I), DataTable(12, I), DataTable(13, I), DataTable(14, I), DataTable(15, I), DataTable(16, I), DataTable(17, I), DataTable(18, I), DataTable(19, I), DataTable(20, I), DataTable(21, I), DataTable(22, I))
+                Next I
 
-            FileClose(ChannelNo)
+                FileClose(ChannelNo)
+            End If
 
         End If
 
-' Both errors and normal fall-through land here, so every path through this handler ends the
-' application.
+' Both errors and normal fall-through land here. A failed save is told and the program stays
+' open; every other path ends the application.
 ErrHandle:
+        If Err.Number <> 0 Then
+            FileClose(ChannelNo)
+            MsgBox("保存できませんでした。")
+            Exit Sub
+        End If
         End
     End Sub
 
@@ -129,8 +140,8 @@ ErrHandle:
 
         FileName = PathName
 
-        ' A missing Excel, an unreadable file or any other failure jumps to the end and returns
-        ' without a message.
+        ' A missing Excel, an unreadable file or any other failure jumps to the end, quits the
+        ' Excel already started and returns without a message.
         On Error GoTo ErrHandle
 
         ' Comparing a String to Nothing with = treats Nothing as "", so an empty label also exits
@@ -161,6 +172,8 @@ ErrHandle:
 
 
 ErrHandle:
+        '開けなかったときは Excel を終了する
+        If Not xlApp Is Nothing Then xlApp.Quit()
 
     End Sub
     Private Sub Text14_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text14.TextChanged
@@ -230,8 +243,8 @@ ErrHandle:
         End If
     End Sub
     ''' <summary>
-    ''' Offers to save the current records, then always clears the form and record counters for a
-    ''' new session.
+    ''' Offers to save the current records, then clears the form and record counters for a new
+    ''' session. A cancelled or failed save keeps the form as it is.
     ''' </summary>
     Public Sub mnuClose_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuClose.Click
 
@@ -249,13 +262,16 @@ ErrHandle:
                     Dim btn As System.Windows.Forms.DialogResult = SaveFileDialog1.ShowDialog
                     If btn = System.Windows.Forms.DialogResult.OK Then
                         Dim fileName As String = SaveFileDialog1.FileName
+                    Else
+                        ' Cancelling the dialog neither saves nor clears the form.
+                        Exit Sub
                     End If
 
                     PathName = SaveFileDialog1.FileName
 
 
-                    ' From here on an error skips the rest of the save and goes straight to the
-                    ' reset at ErrHandle.
+                    ' From here on an error skips the rest of the save and goes straight to
+                    ' ErrHandle, which tells the user and keeps the form.
                     On Error GoTo ErrHandle
 
 
@@ -310,24 +326,33 @@ ErrHandle:
         If Text14.Text <> "" And Val(Label52.Text) >= 1 Then
             Answer = MsgBox("上書きして保存しますか？", MsgBoxStyle.Question Or MsgBoxStyle.YesNo)
 
-            '空いているファイル番号を取得
-            ChannelNo = FreeFile()
+            If Answer = MsgBoxResult.Yes Then
+                '空いているファイル番号を取得
+                ChannelNo = FreeFile()
 
-            FileOpen(ChannelNo, PathName, OpenMode.Output)
+                setData()
+
+                FileOpen(ChannelNo, PathName, OpenMode.Output)
 
 
-            For I = 0 To MaxRec
-                WriteLine(ChannelNo, DataTable(1, I), DataTable(2, I), DataTable(3, I), DataTable(4, I), DataTable(5, I), DataTable(6, I), DataTable(7, I), DataTable(8, I), DataTable(9, I), DataTable(10, I), DataTable(11, I), DataTable(12, I), DataTable(13, I), DataTable(14, I), DataTable(15, I), DataTable(16, I), DataTable(17, I), DataTable(18, I), DataTable(19, I), DataTable(20, I), DataTable(21, I), DataTable(22, I))
-            Next I
+                For I = 0 To MaxRec
+                    WriteLine(ChannelNo, DataTable(1, I), DataTable(2, I), DataTable(3, I), DataTable(4, I), DataTable(5, I), DataTable(6, I), DataTable(7, I), DataTable(8, I), DataTable(9, I), DataTable(10, I), DataTable(11, I), DataTable(12, I), DataTable(13, I), DataTable(14, I), DataTable(15, I), DataTable(16, I), DataTable(17, I), DataTable(18, I), DataTable(19, I), DataTable(20, I), DataTable(21, I), DataTable(22, I))
+                Next I
 
-            FileClose(ChannelNo)
+                FileClose(ChannelNo)
+            End If
 
 
         End If
 
-' Both errors and normal fall-through reach this label, so the form is reset for a new session
-' even when the save failed.
+' Both errors and normal fall-through reach this label. After a failed save the user is told
+' and the form is kept; otherwise it is reset for a new session.
 ErrHandle:
+        If Err.Number <> 0 Then
+            FileClose(ChannelNo)
+            MsgBox("保存できませんでした。")
+            Exit Sub
+        End If
 
         Label30.Text = "なし"
         Label31.Text = "なし"
@@ -368,11 +393,13 @@ ErrHandle:
 
         If Text14.Text <> "" Then
             If アラームAToolStripMenuItem.Checked Then Answer = MsgBox("上書きして保存しますか？", MsgBoxStyle.Question Or MsgBoxStyle.YesNo)
+            If Answer = CStr(MsgBoxResult.No) Then Exit Sub
 
             ChannelNo = FreeFile()
 
-            ' PathName is overwritten with DataTable as it stands; setData is not called and no
-            ' header is set here.
+            ' setData stores the record on screen and the header row, then PathName is
+            ' overwritten with DataTable.
+            setData()
             FileOpen(ChannelNo, PathName, OpenMode.Output)
 
             For I = 0 To MaxRec
@@ -384,6 +411,10 @@ ErrHandle:
         End If
 
 ErrHandle:
+        If Err.Number <> 0 Then
+            FileClose(ChannelNo)
+            MsgBox("保存できませんでした。")
+        End If
 
     End Sub
     Public Sub mnuSaveAs_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSaveAs.Click
@@ -403,6 +434,8 @@ ErrHandle:
         Dim btn As System.Windows.Forms.DialogResult = SaveFileDialog1.ShowDialog
         If btn = System.Windows.Forms.DialogResult.OK Then
             Dim fileName As String = SaveFileDialog1.FileName
+        Else
+            Exit Sub
         End If
 
         PathName = SaveFileDialog1.FileName
@@ -445,6 +478,10 @@ ErrHandle:
         FileClose(ChannelNo)
 
 ErrHandle:
+        If Err.Number <> 0 Then
+            FileClose(ChannelNo)
+            MsgBox("保存できませんでした。")
+        End If
 
     End Sub
     Private Sub Option1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option1.CheckedChanged

@@ -143,14 +143,13 @@ Partial Friend Class Form1
             Label4.Text = 1
         End If
 
-        ' This resets Label47 to the bare flag, replacing any medication count added earlier
-        ' through Label47.
+        ' Label47 is the flag plus the medication flag Label44, as Option9 and Option10 set it.
         If Val(Text1.Text) < 130 And Val(Text2.Text) < 85 Then
             Label40.Text = 0
-            Label47.Text = 0
+            Label47.Text = Val(Label44.Text)
         Else
             Label40.Text = 1
-            Label47.Text = 1
+            Label47.Text = 1 + Val(Label44.Text)
         End If
 
 		' Each field colours only its own value: systolic from 130, diastolic from 85.
@@ -173,10 +172,10 @@ Partial Friend Class Form1
 
         If Val(Text1.Text) < 130 And Val(Text2.Text) < 85 Then
             Label40.Text = 0
-            Label47.Text = 0
+            Label47.Text = Val(Label44.Text)
         Else
             Label40.Text = 1
-            Label47.Text = 1
+            Label47.Text = 1 + Val(Label44.Text)
         End If
 
 

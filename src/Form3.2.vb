@@ -84,10 +84,12 @@ Partial Friend Class Form3
                     MyResult = SaveFileDialog1.ShowDialog
                     If MyResult = DialogResult.OK Then
                         DirBody = SaveFileDialog1.FileName '指定されたﾌｧｲﾙ名を取得
+                    Else
+                        Exit Sub    'キャンセルでは保存もリセットもしない
                     End If
                     PathName = SaveFileDialog1.FileName
-                    ' From here any error, including a failed write, jumps to HELLO, so the form
-                    ' is still reset instead of stopping with an exception.
+                    ' From here any error, including a failed write, jumps to HELLO, which tells
+                    ' the user and keeps the form instead of stopping with an exception.
                     On Error GoTo HELLO
                     Call setData()
                     ' Headers go in after setData, so row 0 holds them whatever setData left
@@ -124,7 +126,7 @@ Partial Friend Class Form3
                     Next Tt
                     FileClose(T)    'ファイルを閉じる
                     ' After a successful Save As the sub returns here, so the reset below runs
-                    ' only for No, for an error, or in the other branches.
+                    ' only for No or in the other branches.
                     Exit Sub
                 ' No falls through to HELLO and clears the form without saving.
                 Case vbNo
@@ -142,6 +144,7 @@ Partial Friend Class Form3
             C = MsgBox("上書きして保存しますか？", MsgBoxStyle.Question + MsgBoxStyle.YesNo)  'メッセージボックスの作成
             If C = vbYes Then
                 T = FreeFile()
+                Call setData()
                 FileOpen(T, PathName, OpenMode.Output)  'ファイルを開く
                 For Tt = 0 To MaxRec Step 1
                     WriteLine(T, DataTable(1, Tt), DataTable(2, Tt), DataTable(3, Tt), DataTable(4, Tt), DataTable(5, Tt), DataTable(6, Tt), DataTable(7, Tt), DataTable(8, Tt), DataTable(9, Tt), DataTable(10, Tt), DataTable(11, Tt), DataTable(12, Tt), DataTable(13, Tt), DataTable(14, Tt), DataTable(15, Tt), DataTable(16, Tt), DataTable(17, Tt), DataTable(18, Tt), DataTable(19, Tt), DataTable(20, Tt), DataTable(21, Tt), DataTable(22, Tt))  'ファイルにデータを出力
@@ -149,9 +152,15 @@ Partial Friend Class Form3
                 FileClose(T)    'ファイルを閉じる
             End If
         End If
-' Reset for the next examinee. Checking Option5 also runs Option5_CheckedChanged, which sets
-' Label25 to 1 and recomputes Label29 from the current waist and BMI text.
+' Reset for the next examinee, but after a failed save the user is told and the form is kept.
+' Checking Option5 also runs Option5_CheckedChanged, which sets Label25 to 1 and recomputes
+' Label29 from the current waist and BMI text.
 HELLO:
+        If Err.Number <> 0 Then
+            FileClose(T)
+            MsgBox("保存できませんでした。")
+            Exit Sub
+        End If
 
         Label30.Text = "なし"
         Label31.Text = "なし"
@@ -185,6 +194,7 @@ HELLO:
             C = MsgBox("上書きして保存しますか？", MsgBoxStyle.Question + MsgBoxStyle.YesNo)  'メッセージボックスの作成 
             If C = vbYes Then
                 T = FreeFile()
+                Call setData()
                 FileOpen(T, PathName, OpenMode.Output)  'ファイルを開く
                 For Tt = 0 To MaxRec Step 1
                     WriteLine(T, DataTable(1, Tt), DataTable(2, Tt), DataTable(3, Tt), DataTable(4, Tt), DataTable(5, Tt), DataTable(6, Tt), DataTable(7, Tt), DataTable(8, Tt), DataTable(9, Tt), DataTable(10, Tt), DataTable(11, Tt), DataTable(12, Tt), DataTable(13, Tt), DataTable(14, Tt), DataTable(15, Tt), DataTable(16, Tt), DataTable(17, Tt), DataTable(18, Tt), DataTable(19, Tt), DataTable(20, Tt), DataTable(21, Tt), DataTable(22, Tt))  'ファイルにデータを出力
@@ -193,6 +203,10 @@ HELLO:
             End If
         End If
 HELLO:
+        If Err.Number <> 0 Then
+            FileClose(T)
+            MsgBox("保存できませんでした。")
+        End If
     End Sub
 
     '名前を付けて保存
@@ -203,14 +217,16 @@ HELLO:
         SaveFileDialog1.Filter = FileFilter '検索拡張子を限定
         ' In VB a string compared with Nothing is compared as empty, so only a blank Label52 skips
         ' saving; "0" still saves.
+        Dim T, Tt As Short
         If Label52.Text <> Nothing Then  '  データが存在する場合
             Dim MyResult As DialogResult
             Dim DirBody As String
-            Dim T, Tt As Short
 
             MyResult = SaveFileDialog1.ShowDialog
             If MyResult = DialogResult.OK Then
                 DirBody = SaveFileDialog1.FileName '指定されたﾌｧｲﾙ名を取得
+            Else
+                Exit Sub    'キャンセルでは前のファイル名を残す
             End If
             PathName = SaveFileDialog1.FileName
             Call setData()
@@ -245,6 +261,10 @@ HELLO:
 
         End If
 HELLO1:
+        If Err.Number <> 0 Then
+            FileClose(T)
+            MsgBox("保存できませんでした。")
+        End If
     End Sub
 
 #End Region
@@ -444,14 +464,13 @@ HELLO1:
             Label4.Text = 1
         End If
 
-        ' Label47 is set to the same value as Label40 here. Option9 and Option10 write it as
-        ' Label40 plus Label44.
+        ' Label47 is Label40 plus Label44, as Option9 and Option10 write it.
         If Val(Text1.Text) < 130 And Val(Text2.Text) < 85 Then
             Label40.Text = 0
-            Label47.Text = 0
+            Label47.Text = Val(Label44.Text)
         Else
             Label40.Text = 1
-            Label47.Text = 1
+            Label47.Text = 1 + Val(Label44.Text)
         End If
         ' The colour reflects only the systolic value. Text2 colours the diastolic one.
         If Val(Text1.Text) >= 130 Then
@@ -473,10 +492,10 @@ HELLO1:
 
         If Val(Text1.Text) < 130 And Val(Text2.Text) < 85 Then
             Label40.Text = 0
-            Label47.Text = 0
+            Label47.Text = Val(Label44.Text)
         Else
             Label40.Text = 1
-            Label47.Text = 1
+            Label47.Text = 1 + Val(Label44.Text)
         End If
 
         If Val(Text2.Text) >= 85 Then

@@ -198,12 +198,12 @@ Partial Class Form3
                 TargetRec = TargetRec + 1
                 lblRec.Text = "New/" & Trim(Str(TargetRec))
                 Label52.Text = (Trim(Str(TargetRec)))
-            ' On the last stored record: the position steps onto the new slot before setData and
-            ' NewData run.
+            ' On the last stored record: setData keeps its edits, then the position steps onto the
+            ' new slot and NewData clears the fields.
             Case MaxRec
                 MaxRec = MaxRec
-                TargetRec = TargetRec + 1
                 setData()
+                TargetRec = TargetRec + 1
                 NewData()
                 lblRec.Text = "New/" & Trim(Str(TargetRec))
                 Label52.Text = (Trim(Str(TargetRec)))

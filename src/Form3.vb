@@ -264,8 +264,8 @@ Partial Friend Class Form3
 
             Case MaxRec
                 MaxRec = MaxRec
-                TargetRec = TargetRec + 1
                 setData()
+                TargetRec = TargetRec + 1
                 NewData()
                 Me.lblRec.Text = "New/" & Trim(Str(TargetRec))
                 Label52.Text = Trim(Str(TargetRec))
@@ -391,6 +391,8 @@ Partial Friend Class Form3
                     Dim RESULT As DialogResult = SaveFileDialog1.ShowDialog()
 					If RESULT = System.Windows.Forms.DialogResult.OK Then
                         Dim fileName As String = SaveFileDialog1.FileName
+					Else
+						Exit Sub    'キャンセルでは保存も終了もしない
 					End If
 					PathName = SaveFileDialog1.FileName
 					' Stores the visible form at TargetRec before writing, so the current record's
@@ -439,10 +441,11 @@ Partial Friend Class Form3
 			End
 		End If
 		If Text14.Text <> "" And Val(Label52.Text) >= 1 Then
-			' This branch writes DataTable as it stands to PathName; setData is not called here.
+			' This branch stores the visible form with setData, then writes DataTable to PathName.
 			yn = CStr(MsgBox("上書きして保存しますか？", MsgBoxStyle.Question + MsgBoxStyle.YesNo))
 			If yn = CStr(MsgBoxResult.Yes) Then
 				NewFile = FreeFile
+				setData()
 				FileOpen(NewFile, PathName, OpenMode.Output)
 				For j = 0 To MaxRec
 					WriteLine(NewFile, DataTable(1, j), DataTable(2, j), DataTable(3, j), DataTable(4, j), DataTable(5, j), DataTable(6, j), DataTable(7, j), DataTable(8, j), DataTable(9, j), DataTable(10, j), DataTable(11, j), DataTable(12, j), DataTable(13, j), DataTable(14, j), DataTable(15, j), DataTable(16, j), DataTable(17, j), DataTable(18, j), DataTable(19, j), DataTable(20, j), DataTable(21, j), DataTable(22, j))
@@ -463,7 +466,7 @@ Partial Friend Class Form3
 		addr1 = PathName
 		
 		' Every failure, such as Excel not being installed or an empty PathName, jumps to
-		' ErrHandler and is dropped without a message.
+		' ErrHandler, which quits the Excel already started, and is dropped without a message.
 		On Error GoTo ErrHandler
 		
 		If Label52.Text <> "" Then
@@ -486,6 +489,7 @@ Partial Friend Class Form3
 			App1 = Nothing
 		End If
 ErrHandler: 
+		If Not App1 Is Nothing Then App1.Quit()
 	End Sub
 	
 	''' <summary>

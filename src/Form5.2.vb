@@ -10,14 +10,16 @@ Partial Friend Class Form5
   ''' </summary>
   Public Sub mnuSaveAs_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSaveAs.Click
     SaveFileDialog1.InitialDirectory = "C:\Metabo Check"
-    ' From here on, any error jumps to the end of the sub with no message. The InitialDirectory
-    ' line above runs before this and is not covered by it.
+    ' From here on, any error jumps to the end of the sub, which closes the file and tells the
+    ' user. The InitialDirectory line above runs before this and is not covered by it.
     On Error GoTo ErrHandler
     SaveFileDialog1.Filter = FileFilter
     If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
       Dim UserChoice As String = SaveFileDialog1.FileName
+    Else
+      Exit Sub
     End If
-    ' The save path is read from FileName after the If block, whatever the dialog returned.
+    ' The save path is read from FileName after the dialog returned OK.
     PathName = SaveFileDialog1.FileName
     ' setData runs before the file is opened, so the file gets whatever DataTable holds after that
     ' call.
@@ -58,6 +60,10 @@ Partial Friend Class Form5
     FileClose(1)
     Dim BGLunit As Boolean = Option1.Checked
 ErrHandler:
+    If Err.Number <> 0 Then
+      FileClose(1)
+      MsgBox("保存できませんでした。")
+    End If
   End Sub
 
   Private Sub Text10_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text10.TextChanged
@@ -194,11 +200,10 @@ ErrHandler:
 
   Private Sub Text2_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text2.TextChanged
     ' The difference times 7000 is not rounded, and it goes negative when Text2 is greater than
-    ' Text1. For example, 180 and 175 give 5 x 7000 = 35000. This branch exits before
-    ' fTextBoxNumberCheck.
-    If Val(Text2.Text()) <> 0 Then Text3.Text() = (Val(Text1.Text()) - Val(Text2.Text())) * 7000 : Exit Sub
-    ' Empty, "0" and non-numeric text all read as 0 and clear Text3. The number check is reached
-    ' only on this branch.
+    ' Text1. For example, 180 and 175 give 5 x 7000 = 35000. Both branches run
+    ' fTextBoxNumberCheck before they exit.
+    If Val(Text2.Text()) <> 0 Then Text3.Text() = (Val(Text1.Text()) - Val(Text2.Text())) * 7000 : fTextBoxNumberCheck(Text2) : Exit Sub
+    ' Empty, "0" and non-numeric text all read as 0 and clear Text3.
     If Val(Text2.Text()) = 0 Then Text3.Text() = vbNullString : fTextBoxNumberCheck(Text2) : Exit Sub
   End Sub
 

@@ -152,14 +152,14 @@ Partial Friend Class Form5
 
     End Sub
     Private Sub Text7_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text7.TextChanged
-        ' The number check on Text7 runs only in the zero branch, so a nonzero entry here is never
-        ' passed to fTextBoxNumberCheck.
+        ' The number check on Text7 runs in both branches.
         If Val(Text7.Text) <> 0 Then
             ' The difference is not rounded, unlike the totals elsewhere on this form. Binary
             ' doubles can leave long fractions: 70.1 minus 70 is not exactly 0.1, so the text can
             ' end in a run of 9s instead of showing 700. If Text6 is below Text7 the result is
             ' negative, for example (68 - 70) * 7000 = -14000.
             Text8.Text = CStr((Val(Text6.Text) - Val(Text7.Text)) * 7000)
+            fTextBoxNumberCheck(Text7)
         ElseIf Val(Text7.Text) = 0 Then
             ' A second weight that is blank, zero or non-numeric clears the result instead of
             ' showing Text6 * 7000.

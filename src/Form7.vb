@@ -9,7 +9,7 @@ Friend Class Form7
         If Dir(DataFile) <> "" Then
             nFile = FreeFile()
             FileOpen(nFile, DataFile, OpenMode.Input)
-            Text1.Text = LineInput(nFile)
+            If Not EOF(nFile) Then Text1.Text = LineInput(nFile)
             FileClose(nFile)
         End If
     End Sub

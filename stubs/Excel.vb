@@ -13,6 +13,11 @@ Namespace Excel
                 Return Me
             End Get
         End Property
+
+        '印刷が失敗したときに呼ばれる。プロセスを持たないので、閉じて見えなくするだけ
+        Public Sub Quit()
+            Visible = False
+        End Sub
     End Class
 
     Public Class Workbooks

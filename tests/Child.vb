@@ -15,14 +15,47 @@ Friend Module Child
                 f.Show()
                 Form1Tests.Fill(f)
                 f.Command5.PerformClick()
+                Ui.Answer(Ui.Press("Yes"), Ui.Cancel())
+                f.mnuExit.PerformClick()
+                Console.WriteLine("kept " & f.lblRec.Text)
                 Ui.Answer(Ui.Press("Yes"), Ui.Choose(Path.GetFullPath("exit.csv")))
+                f.mnuExit.PerformClick()
+            Case "Form1ExitNo"
+                '保存したファイルを開いたまま直し、終了で上書きを断る
+                Dim f As New Form1
+                f.Show()
+                Form1Tests.Fill(f)
+                f.Command5.PerformClick()
+                Ui.Answer(Ui.Choose(Path.GetFullPath("exit.csv")))
+                f.mnuSaveAs.PerformClick()
+                f.mnuSave.PerformClick()
+                f.Command6.PerformClick()
+                f.Text13.Text = "佐藤"
+                f.Command4.PerformClick()
+                Ui.Answer(Ui.Press("No"))
                 f.mnuExit.PerformClick()
             Case "Form3Exit"
                 Dim f As New Form3
                 f.Show()
                 Form3Tests.Fill(f)
                 f.Command5.PerformClick()
+                Ui.Answer(Ui.Press("Yes"), Ui.Cancel())
+                f.mnuExit.PerformClick()
+                Console.WriteLine("kept " & f.lblRec.Text)
                 Ui.Answer(Ui.Press("Yes"), Ui.Choose(Path.GetFullPath("exit.csv")))
+                f.mnuExit.PerformClick()
+            Case "Form3ExitYes"
+                '保存したファイルを開いたまま直し、終了で上書きする
+                Dim f As New Form3
+                f.Show()
+                Form3Tests.Fill(f)
+                f.Command5.PerformClick()
+                Ui.Answer(Ui.Choose(Path.GetFullPath("exit.csv")), Ui.Press("Yes"))
+                f.mnuSaveAs.PerformClick()
+                f.mnuSave.PerformClick()
+                f.Command6.PerformClick()
+                f.Text13.Text = "山田太郎"
+                Ui.Answer(Ui.Press("Yes"))
                 f.mnuExit.PerformClick()
         End Select
         Console.WriteLine("not ended")

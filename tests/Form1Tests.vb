@@ -120,6 +120,10 @@ Public Class Form1Tests
         f.Command6.PerformClick()
         Assert.Equal("1/1", f.lblRec.Text)
         Assert.Equal("山田", f.Text13.Text)
+        f.Text13.Text = "山田太郎"
+        f.Command5.PerformClick()
+        f.Command6.PerformClick()
+        Assert.Equal("山田太郎", f.Text13.Text)
         For i = 1 To 14
             f.Command5.PerformClick()
         Next
@@ -160,6 +164,33 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub CloseKeepsFormOnCancelAndFileOnNo()
+        Dim f = Open()
+        Fill(f)
+        f.Command5.PerformClick()
+        Ui.Answer(Ui.Press("Yes"), Ui.Cancel())
+        f.mnuClose.PerformClick()
+        Ui.Done()
+        Assert.Equal("New/2", f.lblRec.Text)
+        Dim file = Path.GetFullPath("close.csv")
+        Ui.Answer(Ui.Choose(file))
+        f.mnuSaveAs.PerformClick()
+        Ui.Done()
+        f.mnuSave.PerformClick()
+        Dim saved = IO.File.ReadAllText(file)
+        f.Command6.PerformClick()
+        f.Text13.Text = "佐藤"
+        f.Command4.PerformClick()
+        Ui.Answer(Ui.Press("No"))
+        f.mnuClose.PerformClick()
+        Ui.Done()
+        Assert.Equal("上書きして保存しますか？", Ui.Messages(0))
+        Assert.Equal(saved, IO.File.ReadAllText(file))
+        Assert.Equal("New/1", f.lblRec.Text)
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub SaveAsWritesCsvAndSaveRewritesIt()
         Dim f = Open()
         Fill(f)
@@ -188,14 +219,71 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub SaveKeepsFileOnCancelOrNoAndStoresScreenOnYes()
+        Dim f = Open()
+        Fill(f)
+        f.Command5.PerformClick()
+        Dim file = Path.GetFullPath("people.csv")
+        Ui.Answer(Ui.Choose(file))
+        f.mnuSaveAs.PerformClick()
+        Ui.Done()
+        Dim saved = IO.File.ReadAllText(file)
+        f.Command6.PerformClick()
+        f.Text13.Text = "山田太郎"
+        Ui.Answer(Ui.Cancel())
+        f.mnuSaveAs.PerformClick()
+        Ui.Done()
+        Assert.Equal(saved, IO.File.ReadAllText(file))
+        f.アラームAToolStripMenuItem.PerformClick()
+        Ui.Answer(Ui.Press("No"))
+        f.mnuSave.PerformClick()
+        Ui.Done()
+        Assert.Equal(saved, IO.File.ReadAllText(file))
+        Ui.Answer(Ui.Press("Yes"))
+        f.mnuSave.PerformClick()
+        Ui.Done()
+        Assert.Contains("""山田太郎""", IO.File.ReadAllLines(file)(1))
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub FailedSaveIsShown()
+        Dim f = Open()
+        Fill(f)
+        f.Command5.PerformClick()
+        Dim file = Path.GetFullPath("locked.csv")
+        Using New FileStream(file, FileMode.Create, FileAccess.ReadWrite, FileShare.None)
+            Ui.Answer(Ui.Choose(file), Ui.Press("OK"), Ui.Press("OK"))
+            f.mnuSaveAs.PerformClick()
+            Ui.Done()
+            Assert.Equal("保存できませんでした。", Ui.Messages.Last())
+            Ui.Answer(Ui.Press("OK"))
+            f.mnuSave.PerformClick()
+            Ui.Done()
+            Assert.Equal("保存できませんでした。", Ui.Messages(0))
+        End Using
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub ExitOffersToSaveWritesAndEnds()
         Ui.Folder()
         Dim output = Child.Run("Form1Exit")
         Assert.Contains("保存して終了しますか？", output)
+        Assert.Contains("kept New/2", output)
         Assert.DoesNotContain("not ended", output)
         Dim lines = IO.File.ReadAllLines("exit.csv")
         Assert.Equal(2, lines.Length)
         Assert.Contains("""山田""", lines(1))
+    End Sub
+
+    <Fact>
+    Public Sub ExitKeepsFileWhenOverwriteIsRefused()
+        Ui.Folder()
+        Dim output = Child.Run("Form1ExitNo")
+        Assert.Contains("上書きして保存しますか？", output)
+        Assert.DoesNotContain("not ended", output)
+        Assert.Contains("""山田""", IO.File.ReadAllLines("exit.csv")(1))
     End Sub
 
     <Fact>

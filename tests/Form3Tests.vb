@@ -74,7 +74,9 @@ Public Class Form3Tests
         Dim f = Open()
         Fill(f)
         f.Command5.PerformClick()
-        f.Command6.PerformClick()
+        f.Text13.Text = "佐藤"
+        f.Command5.PerformClick()
+        f.Command8.PerformClick()
         f.Text13.Text = "山田太郎"
         f.Command4.PerformClick()
         f.Command3.PerformClick()
@@ -105,6 +107,11 @@ Public Class Form3Tests
         Assert.Equal("3/3", f.lblRec.Text)
         f.Command6.PerformClick()
         Assert.Equal("佐藤", f.Text13.Text)
+        f.Command7.PerformClick()
+        f.Text13.Text = "鈴木"
+        f.Command5.PerformClick()
+        f.Command6.PerformClick()
+        Assert.Equal("鈴木", f.Text13.Text)
         f.Dispose()
     End Sub
 
@@ -117,6 +124,10 @@ Public Class Form3Tests
         Assert.Equal("New/1", f.lblRec.Text)
         Fill(f)
         f.Command5.PerformClick()
+        Ui.Answer(Ui.Press("Yes"), Ui.Cancel())
+        f.mnuClose.PerformClick()
+        Ui.Done()
+        Assert.Equal("New/2", f.lblRec.Text)
         Ui.Answer(Ui.Press("No"))
         f.mnuClose.PerformClick()
         Ui.Done()
@@ -158,10 +169,19 @@ Public Class Form3Tests
         Ui.Folder()
         Dim output = Child.Run("Form3Exit")
         Assert.Contains("保存して終了しますか？", output)
+        Assert.Contains("kept New/2", output)
         Assert.DoesNotContain("not ended", output)
         Dim lines = IO.File.ReadAllLines("exit.csv")
         Assert.Equal(2, lines.Length)
         Assert.Contains("""山田""", lines(1))
+    End Sub
+
+    <Fact>
+    Public Sub ExitOverwriteStoresTheScreen()
+        Ui.Folder()
+        Dim output = Child.Run("Form3ExitYes")
+        Assert.DoesNotContain("not ended", output)
+        Assert.Contains("""山田太郎""", IO.File.ReadAllLines("exit.csv")(1))
     End Sub
 
     <Fact>

@@ -73,6 +73,11 @@ Public Class Form5Tests
         Assert.Equal("""80"",""75"",""90"",""""", lines(21))
         Assert.Equal("""1001"",""山田""", lines(22))
         Assert.Equal("""市民病院""", lines(24))
+        plan.Text2.Text = "70"
+        Ui.Answer(Ui.Cancel())
+        plan.mnuSaveAs.PerformClick()
+        Ui.Done()
+        Assert.Equal(lines, IO.File.ReadAllLines(file))
 
         plan.mnuNew.PerformClick()
         Assert.Equal("", plan.Text111.Text)
@@ -92,6 +97,19 @@ Public Class Form5Tests
         Assert.Equal("市民病院", plan.TextBox1.Text)
         plan.mnuExit.PerformClick()
         Assert.True(plan.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub FailedSaveIsShown()
+        Dim plan = OpenPlan()
+        Dim file = Path.GetFullPath("locked.txt")
+        Using New FileStream(file, FileMode.Create, FileAccess.ReadWrite, FileShare.None)
+            Ui.Answer(Ui.Choose(file), Ui.Press("OK"), Ui.Press("OK"))
+            plan.mnuSaveAs.PerformClick()
+            Ui.Done()
+        End Using
+        Assert.Equal("保存できませんでした。", Ui.Messages.Last())
+        plan.Dispose()
     End Sub
 
     <Fact>

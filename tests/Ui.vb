@@ -60,8 +60,20 @@ Friend Module Ui
                    For Each c As Control In f.Controls
                        If TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then c.Text = path
                    Next
+                   '上書きの確認が開いても時計が止まらないよう、押すのは Tick のあと
                    For Each c As Control In f.Controls
-                       If TypeOf c Is Button AndAlso (c.Text = "Save" OrElse c.Text = "Open") Then CType(c, Button).PerformClick()
+                       If TypeOf c Is Button AndAlso (c.Text = "Save" OrElse c.Text = "Open") Then f.BeginInvoke(New Action(AddressOf CType(c, Button).PerformClick))
+                   Next
+                   Return True
+               End Function
+    End Function
+
+    'ファイルのダイアログを取り消す
+    Function Cancel() As Func(Of Form, Boolean)
+        Return Function(f As Form)
+                   If f.GetType().Name <> "DialogForm" Then Return False
+                   For Each c As Control In f.Controls
+                       If TypeOf c Is Button AndAlso c.Text = "Cancel" Then CType(c, Button).PerformClick()
                    Next
                    Return True
                End Function
