@@ -26,7 +26,7 @@ Partial Class Form1
 	Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
 	Friend WithEvents mnuExit As System.Windows.Forms.ToolStripMenuItem
 	Friend WithEvents mnuTool As System.Windows.Forms.ToolStripMenuItem
-	Friend WithEvents mneShidou As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents mnuShidou As System.Windows.Forms.ToolStripMenuItem
 	Public WithEvents Frame4 As System.Windows.Forms.Panel
 	Public WithEvents Frame5 As System.Windows.Forms.Panel
 	Public WithEvents Frame6 As System.Windows.Forms.Panel
@@ -93,7 +93,7 @@ Partial Class Form1
 		Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
 		Me.mnuExit = New System.Windows.Forms.ToolStripMenuItem
 		Me.mnuTool = New System.Windows.Forms.ToolStripMenuItem
-		Me.mneShidou = New System.Windows.Forms.ToolStripMenuItem
+		Me.mnuShidou = New System.Windows.Forms.ToolStripMenuItem
 		Me.設定SToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
 		Me.パスワードPToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
 		Me.アラームAToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -267,14 +267,14 @@ Partial Class Form1
 		'
 		'mnuTool
 		'
-		Me.mnuTool.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mneShidou})
+		Me.mnuTool.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuShidou})
 		Me.mnuTool.Name = "mnuTool"
 		Me.mnuTool.Text = "ツール"
 		'
-		'mneShidou
+		'mnuShidou
 		'
-		Me.mneShidou.Name = "mneShidou"
-		Me.mneShidou.Text = "保健指導"
+		Me.mnuShidou.Name = "mnuShidou"
+		Me.mnuShidou.Text = "保健指導"
 		'
 		'設定SToolStripMenuItem
 		'

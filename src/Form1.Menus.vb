@@ -103,7 +103,7 @@ Partial Friend Class Form1
 
     End Sub
 
-    Private Sub TextBox13_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text13.TextChanged
+    Private Sub Text13_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text13.TextChanged
 
     End Sub
 
@@ -127,7 +127,7 @@ Partial Friend Class Form1
 
     End Sub
 
-    Private Sub 施設ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 施設名ToolStripMenuItem.Click
+    Private Sub 施設名ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 施設名ToolStripMenuItem.Click
 
         Dim frm7 As Form7
         frm7 = New Form7

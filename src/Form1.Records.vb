@@ -393,8 +393,8 @@ Partial Friend Class Form1
             Label13.Text = 0
         End If
     End Sub
-    'UPGRADE_WARNING: イベント mneShidou.Click は Windows フォーム デザイナに指定されているハンドルを持ちます。 ClickEventHandler ハンドルは手動で追加してください。
-    Public Sub mneShidou_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mneShidou.Click
+    'UPGRADE_WARNING: イベント mnuShidou.Click は Windows フォーム デザイナに指定されているハンドルを持ちます。 ClickEventHandler ハンドルは手動で追加してください。
+    Public Sub mnuShidou_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuShidou.Click
         'チェック開始ボタンをクリックすることで点検実施へ進む
         'Form 値渡し　…資料編Ⅲ　フォームモジュール8.8 フォーム間の値の受け渡し
 

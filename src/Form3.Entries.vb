@@ -579,7 +579,7 @@ Partial Friend Class Form3
         fTextBoxNumberCheck(Text15)
     End Sub
 
-    Private Sub Form3_Load_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '新規作成の状態で開く
         _mnuNew_0_Click(sender, e)
 

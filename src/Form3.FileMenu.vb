@@ -88,9 +88,9 @@ Partial Friend Class Form3
                         Exit Sub    'キャンセルでは保存もリセットもしない
                     End If
                     PathName = SaveFileDialog1.FileName
-                    ' From here any error, including a failed write, jumps to HELLO, which tells
+                    ' From here any error, including a failed write, jumps to ErrHandle, which tells
                     ' the user and keeps the form instead of stopping with an exception.
-                    On Error GoTo HELLO
+                    On Error GoTo ErrHandle
                     Call setData()
                     ' Headers go in after setData, so row 0 holds them whatever setData left
                     ' there.
@@ -128,7 +128,7 @@ Partial Friend Class Form3
                     ' After a successful Save As the sub returns here, so the reset below runs
                     ' only for No or in the other branches.
                     Exit Sub
-                ' No falls through to HELLO and clears the form without saving.
+                ' No falls through to ErrHandle and clears the form without saving.
                 Case vbNo
 
                 Case Else
@@ -155,7 +155,7 @@ Partial Friend Class Form3
 ' Reset for the next examinee, but after a failed save the user is told and the form is kept.
 ' Checking Option5 also runs Option5_CheckedChanged, which sets Label25 to 1 and recomputes
 ' Label29 from the current waist and BMI text.
-HELLO:
+ErrHandle:
         If Err.Number <> 0 Then
             FileClose(T)
             MsgBox("保存できませんでした。")
@@ -189,7 +189,7 @@ HELLO:
         ' The overwrite prompt appears only when a file name came from OpenFileDialog1, but the
         ' data is written to PathName.
         Text14.Text = OpenFileDialog1.FileName
-        On Error GoTo HELLO
+        On Error GoTo ErrHandle
         If Text14.Text <> "" Then
             C = MsgBox("上書きして保存しますか？", MsgBoxStyle.Question + MsgBoxStyle.YesNo)  'メッセージボックスの作成 
             If C = vbYes Then
@@ -202,7 +202,7 @@ HELLO:
                 FileClose(T)    'ファイルを閉じる
             End If
         End If
-HELLO:
+ErrHandle:
         If Err.Number <> 0 Then
             FileClose(T)
             MsgBox("保存できませんでした。")
@@ -211,7 +211,7 @@ HELLO:
 
     '名前を付けて保存
     Public Sub mnuSaveAs_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSaveAs.Click
-        On Error GoTo HELLO1
+        On Error GoTo ErrHandle
         SaveFileDialog1.InitialDirectory = "C:\Metabo Check"    'SaveFileDialogコントロールの初期表示位置指定
 
         SaveFileDialog1.Filter = FileFilter '検索拡張子を限定
@@ -260,7 +260,7 @@ HELLO:
             FileClose(T)    'ファイルを閉じる
 
         End If
-HELLO1:
+ErrHandle:
         If Err.Number <> 0 Then
             FileClose(T)
             MsgBox("保存できませんでした。")

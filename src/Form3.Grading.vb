@@ -19,7 +19,7 @@ Partial Class Form3
     ''' classification comes first, then the Step2, Step1 and sex prompts, each overriding the one
     ''' before.
     ''' </summary>
-    Private Sub Command1_Click_1(ByVal sender As System.Object,
+    Private Sub Command1_Click(ByVal sender As System.Object,
             ByVal e As System.EventArgs) Handles Command1.Click
 
         ' Val returns 0 for empty or non-numeric label text and reads only leading digits, so "1x"
@@ -197,7 +197,7 @@ Partial Class Form3
     ''' This matches Command1 except for the guidance. Where Command1 gives 1.積極的支援, this gives
     ''' 2.動機付け支援, so it never outputs 1.積極的支援.
     ''' </summary>
-    Private Sub Command2_Click_1(ByVal sender As System.Object,
+    Private Sub Command2_Click(ByVal sender As System.Object,
             ByVal e As System.EventArgs) Handles Command2.Click
 
         If Val(Label29.Text) = 1 And Val(Label45.Text) >= 1 And Val(Label46.Text) = 0 And Val(Label47.Text) = 0 Then

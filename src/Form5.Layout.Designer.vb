@@ -13,7 +13,7 @@ Partial Class Form5
         Me.mnuFile = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuNew = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuOpen = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnuClose = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuSaveAs = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuPrint = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuExit = New System.Windows.Forms.ToolStripMenuItem
@@ -232,7 +232,7 @@ Partial Class Form5
         '
         'mnuFile
         '
-        Me.mnuFile.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuNew, Me.mnuOpen, Me.ToolStripMenuItem1, Me.mnuSaveAs, Me.mnuPrint, Me.mnuExit})
+        Me.mnuFile.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuNew, Me.mnuOpen, Me.mnuClose, Me.mnuSaveAs, Me.mnuPrint, Me.mnuExit})
         Me.mnuFile.Name = "mnuFile"
         Me.mnuFile.Size = New System.Drawing.Size(67, 20)
         Me.mnuFile.Text = "ファイル(&F)"
@@ -249,11 +249,11 @@ Partial Class Form5
         Me.mnuOpen.Size = New System.Drawing.Size(186, 22)
         Me.mnuOpen.Text = "開く(&O)..."
         '
-        'ToolStripMenuItem1
+        'mnuClose
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(186, 22)
-        Me.ToolStripMenuItem1.Text = "閉じる(C)"
+        Me.mnuClose.Name = "mnuClose"
+        Me.mnuClose.Size = New System.Drawing.Size(186, 22)
+        Me.mnuClose.Text = "閉じる(C)"
         '
         'mnuSaveAs
         '

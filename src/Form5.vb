@@ -51,7 +51,7 @@ Partial Friend Class Form5
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuClose As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
 
     Public PathName As String                   'テキストファイル パス
@@ -66,7 +66,7 @@ Partial Friend Class Form5
     ''' checks are on, which is the VB default.
     ''' </summary>
     Dim TargetRec As Short                      '機関データベースのテーブル
-    Dim MacRec As Short                         '機器データベースのテーブル
+    Dim MaxRec As Short                         '機器データベースのテーブル
     ''' <summary>
     ''' This is a bare file name with no folder. It is resolved against the process's current
     ''' directory when opened, which is not necessarily the folder of the executable. Anything that

@@ -317,7 +317,7 @@ Public Class Form1Tests
         f.Option6.Checked = True
         f.施設名ToolStripMenuItem.PerformClick()
         Application.OpenForms.OfType(Of Form7)().Last().Close()
-        f.mneShidou.PerformClick()
+        f.mnuShidou.PerformClick()
         Dim plan = Application.OpenForms.OfType(Of Form5)().Last()
         Assert.Equal("1001", plan.Text141.Text)
         Assert.Equal("山田", plan.Text17.Text)

@@ -6,7 +6,7 @@ Public Class Form5Tests
         Dim f As New Form1
         f.Show()
         Form1Tests.Fill(f)
-        f.mneShidou.PerformClick()
+        f.mnuShidou.PerformClick()
         Return Application.OpenForms.OfType(Of Form5)().Last()
     End Function
 
