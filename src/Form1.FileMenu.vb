@@ -11,8 +11,8 @@ Partial Friend Class Form1
 
     Public Sub mnuExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuExit.Click
 
-        Dim Answer As String
-        Dim I, J, ChannelNo, Ar As Short
+        Dim Answer As MsgBoxResult
+        Dim I, ChannelNo As Short
 
         ' Val gives 0 for blank or non-numeric text, so an empty Label52 counts as having nothing
         ' to save.
@@ -25,9 +25,7 @@ Partial Friend Class Form1
                     SaveFileDialog1.Filter = FileFilter
 
                     Dim btn As System.Windows.Forms.DialogResult = SaveFileDialog1.ShowDialog
-                    If btn = System.Windows.Forms.DialogResult.OK Then
-                        Dim fileName As String = SaveFileDialog1.FileName
-                    Else
+                    If btn <> System.Windows.Forms.DialogResult.OK Then
                         ' Cancelling the dialog saves nothing and keeps the program open.
                         Exit Sub
                     End If
@@ -131,14 +129,9 @@ ErrHandle:
     End Sub
 
     Public Sub mnuPrint_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuPrint.Click
-        '◆このコードは未チェックです
-
-        Dim FileName As String
         ' Excel is late-bound through Object, so member names are resolved only at run time and
         ' Excel must be installed.
         Dim xlApp, xlBook As Object
-
-        FileName = PathName
 
         ' A missing Excel, an unreadable file or any other failure jumps to the end, quits the
         ' Excel already started and returns without a message.
@@ -151,7 +144,7 @@ ErrHandle:
         End If
 
 
-        Text14.Text = FileName
+        Text14.Text = PathName
         'Excel.Applicationオブジェクトを作成
         xlApp = CreateObject("Excel.Application")
         'ブックを開く
@@ -184,8 +177,6 @@ ErrHandle:
 
     End Sub
     Private Sub Text3_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text3.TextChanged
-        '◆このコードは未チェックです
-
         If Val(Text3.Text) >= 25 Then
             Text3.ForeColor = Color.Red
         Else
@@ -248,8 +239,8 @@ ErrHandle:
     ''' </summary>
     Public Sub mnuClose_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuClose.Click
 
-        Dim Answer As String
-        Dim I, J, ChannelNo, Ar As Short
+        Dim Answer As MsgBoxResult
+        Dim I, ChannelNo As Short
 
         SaveFileDialog1.InitialDirectory = "C:\Metabo Check"
         SaveFileDialog1.Filter = FileFilter
@@ -260,9 +251,7 @@ ErrHandle:
                 Case MsgBoxResult.Yes
 
                     Dim btn As System.Windows.Forms.DialogResult = SaveFileDialog1.ShowDialog
-                    If btn = System.Windows.Forms.DialogResult.OK Then
-                        Dim fileName As String = SaveFileDialog1.FileName
-                    Else
+                    If btn <> System.Windows.Forms.DialogResult.OK Then
                         ' Cancelling the dialog neither saves nor clears the form.
                         Exit Sub
                     End If
@@ -318,9 +307,6 @@ ErrHandle:
                 Case MsgBoxResult.No
 
             End Select
-        End If
-
-        If Text14.Text = "" And Val(Label52.Text) < 1 Then
         End If
 
         If Text14.Text <> "" And Val(Label52.Text) >= 1 Then
@@ -380,8 +366,8 @@ ErrHandle:
     End Sub
     Public Sub mnuSave_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSave.Click
 
-        Dim Answer As String
-        Dim I, J, ChannelNo, Ar As Short
+        Dim Answer As MsgBoxResult
+        Dim I, ChannelNo As Short
 
         SaveFileDialog1.InitialDirectory = "c:\Metabo Check"
         SaveFileDialog1.CreatePrompt = True
@@ -393,7 +379,7 @@ ErrHandle:
 
         If Text14.Text <> "" Then
             If アラームAToolStripMenuItem.Checked Then Answer = MsgBox("上書きして保存しますか？", MsgBoxStyle.Question Or MsgBoxStyle.YesNo)
-            If Answer = CStr(MsgBoxResult.No) Then Exit Sub
+            If Answer = MsgBoxResult.No Then Exit Sub
 
             ChannelNo = FreeFile()
 
@@ -419,7 +405,7 @@ ErrHandle:
     End Sub
     Public Sub mnuSaveAs_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSaveAs.Click
 
-        Dim I, J, ChannelNo, Ar As Short
+        Dim I, ChannelNo As Short
 
         On Error GoTo ErrHandle
 
@@ -432,9 +418,7 @@ ErrHandle:
         End If
 
         Dim btn As System.Windows.Forms.DialogResult = SaveFileDialog1.ShowDialog
-        If btn = System.Windows.Forms.DialogResult.OK Then
-            Dim fileName As String = SaveFileDialog1.FileName
-        Else
+        If btn <> System.Windows.Forms.DialogResult.OK Then
             Exit Sub
         End If
 

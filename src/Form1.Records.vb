@@ -42,7 +42,6 @@ Partial Friend Class Form1
 			' Stepping from the last stored record keeps its edits, puts TargetRec at MaxRec + 1,
 			' and the label shows New/ followed by that position.
 			Case MaxRec
-				MaxRec = MaxRec
                 setData()
 				TargetRec = TargetRec + 1
                 NewData()
@@ -414,10 +413,8 @@ Partial Friend Class Form1
             ' Only the first line of the file is used as the facility name. An empty file gives
             ' an empty name.
             If Not EOF(i) Then st = LineInput(i)
-            Dim out_Renamed As String
-            out_Renamed = st
             FileClose(i)
-            fd.TextBox1.Text = out_Renamed
+            fd.TextBox1.Text = st
 
         End If
 

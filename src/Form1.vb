@@ -73,8 +73,6 @@ Partial Friend Class Form1
     ''' Record column that setData writes and GetData reads. As a Short it cannot go past 32767.
     ''' </summary>
     Private TargetRec As Short
-    Private Property EndOfStreamException As Boolean
-    Private Property Exception As Boolean
 
     ''' <summary>
     ''' Copies the on-screen values into record TargetRec. It also rewrites the caption row 0 on

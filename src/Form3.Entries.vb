@@ -57,8 +57,7 @@ Partial Friend Class Form3
         If Val(Text9.Text) > 0 Then
             ' Text9 is squared and the result scaled by 10000. For example, Text9 170 and Text10
             ' 70 give 70 / 28900 * 10000 = 24.22, which the "0.0" format shows as 24.2.
-            Dim sngStature As Double = Val(Text10.Text) / (Val(Text9.Text) * Val(Text9.Text)) * 10000.0#
-            Text3.Text = Format(sngStature, "0.0")
+            Text3.Text = Format(Val(Text10.Text) / (Val(Text9.Text) * Val(Text9.Text)) * 10000.0#, "0.0")
         End If
         ' Label29 is 1 when Text12 reaches the limit (85 with Option5, 90 with Option6). It is 2
         ' when Text12 is under the limit but Text3 is 25 or more, and 0 otherwise. BMI is written
@@ -234,8 +233,7 @@ Partial Friend Class Form3
 
     Private Sub Text9_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text9.TextChanged
         If Val(Text9.Text) > 0 Then
-            Dim sngStature As Double = Val(Text10.Text) / (Val(Text9.Text) * Val(Text9.Text)) * 10000.0#
-            Text3.Text = Format(sngStature, "0.0")
+            Text3.Text = Format(Val(Text10.Text) / (Val(Text9.Text) * Val(Text9.Text)) * 10000.0#, "0.0")
         End If
         If Option5.Checked And Val(Text12.Text) >= 85 Then
             Label29.Text = 1

@@ -67,11 +67,9 @@ Partial Friend Class Form3
 
     '閉じる
     Public Sub mnuClose_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuClose.Click
-        Dim C, F As String
-        Dim T, Tt, N As Short
-        Dim DirBody As String
+        Dim C As MsgBoxResult
+        Dim T, Tt As Short
         Dim MyResult As DialogResult
-        Dim RET As String
         SaveFileDialog1.InitialDirectory = "C:\Metabo Check"    'SaveFileDialogコントロールの初期表示位置指定
 
         SaveFileDialog1.Filter = FileFilter '検索拡張子を限定
@@ -82,12 +80,10 @@ Partial Friend Class Form3
                 Case vbYes  'はい
                     '   名前を付けて保存
                     MyResult = SaveFileDialog1.ShowDialog
-                    If MyResult = DialogResult.OK Then
-                        DirBody = SaveFileDialog1.FileName '指定されたﾌｧｲﾙ名を取得
-                    Else
+                    If MyResult <> DialogResult.OK Then
                         Exit Sub    'キャンセルでは保存もリセットもしない
                     End If
-                    PathName = SaveFileDialog1.FileName
+                    PathName = SaveFileDialog1.FileName '指定されたﾌｧｲﾙ名を取得
                     ' From here any error, including a failed write, jumps to ErrHandle, which tells
                     ' the user and keeps the form instead of stopping with an exception.
                     On Error GoTo ErrHandle
@@ -184,7 +180,7 @@ ErrHandle:
     Public Sub mnuSave_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSave.Click
         SaveFileDialog1.InitialDirectory = "C:\Metabo Check"    'SaveFileDialogコントロールの初期表示位置指定
         SaveFileDialog1.CreatePrompt = True
-        Dim C As String
+        Dim C As MsgBoxResult
         Dim T, Tt As Short
         ' The overwrite prompt appears only when a file name came from OpenFileDialog1, but the
         ' data is written to PathName.
@@ -220,15 +216,12 @@ ErrHandle:
         Dim T, Tt As Short
         If Label52.Text <> Nothing Then  '  データが存在する場合
             Dim MyResult As DialogResult
-            Dim DirBody As String
 
             MyResult = SaveFileDialog1.ShowDialog
-            If MyResult = DialogResult.OK Then
-                DirBody = SaveFileDialog1.FileName '指定されたﾌｧｲﾙ名を取得
-            Else
+            If MyResult <> DialogResult.OK Then
                 Exit Sub    'キャンセルでは前のファイル名を残す
             End If
-            PathName = SaveFileDialog1.FileName
+            PathName = SaveFileDialog1.FileName '指定されたﾌｧｲﾙ名を取得
             Call setData()
             DataTable(1, 0) = "番号"
             DataTable(2, 0) = "ID"

@@ -201,7 +201,6 @@ Partial Class Form3
             ' On the last stored record: setData keeps its edits, then the position steps onto the
             ' new slot and NewData clears the fields.
             Case MaxRec
-                MaxRec = MaxRec
                 setData()
                 TargetRec = TargetRec + 1
                 NewData()

@@ -16,9 +16,6 @@ Partial Friend Class Form3
 	Friend WithEvents Label58 As System.Windows.Forms.Label
     Public WithEvents Frame9 As System.Windows.Forms.Panel
 
-    Private Property EndOfStreamException As Boolean
-    Private Property Exception As Boolean
-
 	''' <summary>
 	''' The second index is the record; index 0 holds the column headers. Fields 1 to 22 of record
 	''' TargetRec take the form's values, in the same order GetData reads them and mnuExit writes
@@ -263,7 +260,6 @@ Partial Friend Class Form3
                 Label52.Text = Trim(Str(TargetRec))
 
             Case MaxRec
-                MaxRec = MaxRec
                 setData()
                 TargetRec = TargetRec + 1
                 NewData()
@@ -375,13 +371,13 @@ Partial Friend Class Form3
 
 	
     Public Sub mnuExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuExit.Click
-		Dim yn As String
+		Dim yn As MsgBoxResult
 		Dim NewFile As Short
 		Dim j As Short
 		' Val of an empty record number is 0, so a form with no record number exits without
 		' asking.
 		If Text14.Text = "" And Val(Label52.Text) >= 1 Then
-			yn = CStr(MsgBox("保存して終了しますか？", MsgBoxStyle.Question + MsgBoxStyle.YesNo))
+			yn = MsgBox("保存して終了しますか？", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
 			Select Case yn
 				Case MsgBoxResult.Yes
 					SaveFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
@@ -389,9 +385,7 @@ Partial Friend Class Form3
 					'ファイルの種類を設定します
 					SaveFileDialog1.Filter = FileFilter
                     Dim RESULT As DialogResult = SaveFileDialog1.ShowDialog()
-					If RESULT = System.Windows.Forms.DialogResult.OK Then
-                        Dim fileName As String = SaveFileDialog1.FileName
-					Else
+					If RESULT <> System.Windows.Forms.DialogResult.OK Then
 						Exit Sub    'キャンセルでは保存も終了もしない
 					End If
 					PathName = SaveFileDialog1.FileName
@@ -442,8 +436,8 @@ Partial Friend Class Form3
 		End If
 		If Text14.Text <> "" And Val(Label52.Text) >= 1 Then
 			' This branch stores the visible form with setData, then writes DataTable to PathName.
-			yn = CStr(MsgBox("上書きして保存しますか？", MsgBoxStyle.Question + MsgBoxStyle.YesNo))
-			If yn = CStr(MsgBoxResult.Yes) Then
+			yn = MsgBox("上書きして保存しますか？", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
+			If yn = MsgBoxResult.Yes Then
 				NewFile = FreeFile
 				setData()
 				FileOpen(NewFile, PathName, OpenMode.Output)
@@ -460,17 +454,15 @@ Partial Friend Class Form3
 	End Sub
 	
 	Public Sub mnuPrint_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuPrint.Click
-		Dim addr1 As String
 		Dim Workbook1 As Object
 		Dim App1 As Object
-		addr1 = PathName
 		
 		' Every failure, such as Excel not being installed or an empty PathName, jumps to
 		' ErrHandler, which quits the Excel already started, and is dropped without a message.
 		On Error GoTo ErrHandler
 		
 		If Label52.Text <> "" Then
-			Text14.Text = addr1
+			Text14.Text = PathName
 			
 			' Late binding through CreateObject compiles only because Option Strict is Off in this
 			' file.

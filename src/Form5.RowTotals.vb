@@ -14,11 +14,7 @@ Partial Friend Class Form5
     ' user. The InitialDirectory line above runs before this and is not covered by it.
     On Error GoTo ErrHandler
     SaveFileDialog1.Filter = FileFilter
-    If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
-      Dim UserChoice As String = SaveFileDialog1.FileName
-    Else
-      Exit Sub
-    End If
+    If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
     ' The save path is read from FileName after the dialog returned OK.
     PathName = SaveFileDialog1.FileName
     ' setData runs before the file is opened, so the file gets whatever DataTable holds after that
@@ -58,7 +54,6 @@ Partial Friend Class Form5
     WriteLine(1, DataTable(1, 6), DataTable(2, 6))
     WriteLine(1, DataTable(1, 7))
     FileClose(1)
-    Dim BGLunit As Boolean = Option1.Checked
 ErrHandler:
     If Err.Number <> 0 Then
       FileClose(1)
