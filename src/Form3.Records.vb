@@ -40,7 +40,7 @@ Partial Class Form3
             ' Val reads only the leading number of the base label, and gives 0 when it is empty or
             ' not numeric. The score is then just the flag.
             Label44.Text = 0
-            Label47.Text = CDbl(Val(Label40.Text))
+            Label47.Text = Val(Label40.Text)
             ' The none/present text changes only when a button is checked. With neither checked,
             ' the previous record's text stays.
             Label30.Text = "なし"
@@ -63,7 +63,7 @@ Partial Class Form3
         ' Label31.
         If Option7.Checked = True Then
             Label43.Text = 0
-            Label46.Text = CDbl(Val(Label39.Text))
+            Label46.Text = Val(Label39.Text)
             Label31.Text = "なし"
         End If
         If Option7.Checked = False Then
@@ -83,7 +83,7 @@ Partial Class Form3
         '---------------------------
         If Option3.Checked = True Then
             Label42.Text = 0
-            Label45.Text = CDbl(Val(Label38.Text))
+            Label45.Text = Val(Label38.Text)
             Label32.Text = "なし"
         End If
         If Option3.Checked = False Then
@@ -123,7 +123,7 @@ Partial Class Form3
 
         If Option9.Checked = True Then
             Label44.Text = 0
-            Label47.Text = CDbl(Val(Label40.Text))
+            Label47.Text = Val(Label40.Text)
             Label30.Text = "なし"
         End If
         If Option9.Checked = False Then
@@ -142,7 +142,7 @@ Partial Class Form3
         End If
         If Option7.Checked = True Then
             Label43.Text = 0
-            Label46.Text = CDbl(Val(Label39.Text))
+            Label46.Text = Val(Label39.Text)
             Label31.Text = "なし"
         End If
         If Option7.Checked = False Then
@@ -162,7 +162,7 @@ Partial Class Form3
         '---------------------------
         If Option3.Checked = True Then
             Label42.Text = 0
-            Label45.Text = CDbl(Val(Label38.Text))
+            Label45.Text = Val(Label38.Text)
             Label32.Text = "なし"
         End If
         If Option3.Checked = False Then
